@@ -1,4 +1,4 @@
-' Stand-in: net48's and Mono's Windows Forms lack HighDpiMode, which My/Application.Designer.vb names.
+' Stand-in for a type that net48's and Mono's Windows Forms lack.
 Namespace Global.System.Windows.Forms
     Public Enum HighDpiMode
         SystemAware
